@@ -1,0 +1,6 @@
+''' <summary>
+''' Merges with the designer part, which declares all controls and timers.
+''' </summary>
+Friend Class PRIME_MainNew
+
+End Class
