@@ -146,7 +146,7 @@ Partial Public Class PRIME_Main
     Dim ProdImageThisN_En1 As Image = My.Resources.PRIM_BGsm1
     Dim ProdImageThisN_En2 As Image = My.Resources.PRIM_BGsm2
 
-    Dim PresidiunLink As String = "http://www.gemmaker.example"
+    Friend PresidiunLink As String = "http://www.gemmaker.example"
     Dim ProdLinkPDMTA As String = "http://www.gemmaker.example/PDMT-A.html"
     Dim ProdLinkPDMTC As String = "http://www.gemmaker.example/PDMT-C.html"
     Dim ProdLinkPMT As String = "http://www.gemmaker.example/PMT.html"

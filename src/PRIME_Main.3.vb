@@ -187,7 +187,7 @@ Partial Public Class PRIME_Main
                 ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
 
                 Try
-                    If Double.Parse(tmpServerVersion, System.Globalization.NumberFormatInfo.InvariantInfo) > Double.Parse(SoftwareVersion, System.Globalization.NumberFormatInfo.InvariantInfo) Then
+                    If New Version(tmpServerVersion) > New Version(SoftwareVersion) Then
                         Dim diag_result As MsgBoxResult = MsgBoxResult.Cancel
                         tmrSwCheckMode = 3                      'user checked household soft ware update and found new version available 
 
@@ -285,8 +285,8 @@ Partial Public Class PRIME_Main
     Private Sub CheckSoftwareDownload_ThreadStart()
         SWCheckThread = New Threading.Thread(AddressOf CheckSoftwareDownloadMultiple)
         SWCheckThread.IsBackground = True
-        SWCheckThread.Start()
         tmrSwCheckMode = 1
         tmrUpdateStatusModeNext = 1
+        SWCheckThread.Start()
     End Sub
 End Class

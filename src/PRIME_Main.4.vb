@@ -6,11 +6,6 @@ Partial Public Class PRIME_Main
     Inherits System.Windows.Forms.Form
 
 
-    Private Const AutoposMaxItems As Integer = 19
-
-    Private Const CMD_RDWRSERIAL_RD = &H11
-    Private Const CMD_RDWRSERIAL_WR = &H12
-
     Private Sub DisplayProductAd(ByVal Counting As Boolean)
         Dim I As Integer
         Dim J As Integer
@@ -568,8 +563,8 @@ Partial Public Class PRIME_Main
         btnRIReading_Click(sender, e)
 
         ' Entries 1 to 5 are used, so ServerWebsite needs at least 6 elements.
-        ServerWebsite(1) = "http://www.vendor.example/"
-        ServerWebsite(2) = "http://www.vendor.example/"
+        ServerWebsite(1) = My.Settings.ServerWebsite1
+        ServerWebsite(2) = My.Settings.ServerWebsite2
         ServerWebsite(3) = ""
         ServerWebsite(4) = ""
         ServerWebsite(5) = ""

@@ -490,25 +490,25 @@ Partial Public Class PRIME_Main
         End If
     End Sub
 
-    Private Sub txtS2Hardness_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtS2Hardness_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtS2Hardness.KeyDown
         If e.KeyCode = Keys.Enter Then
             btnSearch2_Click(sender, e)
         End If
     End Sub
 
-    Private Sub txtS2Name_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtS2Name_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtS2Name.KeyDown
         If e.KeyCode = Keys.Enter Then
             btnSearch2_Click(sender, e)
         End If
     End Sub
 
-    Private Sub txtS2RI_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtS2RI_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtS2RI.KeyDown
         If e.KeyCode = Keys.Enter Then
             btnSearch2_Click(sender, e)
         End If
     End Sub
 
-    Private Sub txtS2SG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtS2SG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtS2SG.KeyDown
         If e.KeyCode = Keys.Enter Then
             btnSearch2_Click(sender, e)
         End If
@@ -587,6 +587,7 @@ Partial Public Class PRIME_Main
                                 If MyHIDDevice.ReadAndWriteToDeviceGetData(temp, 20) = True Then
                                     If temp(2) = DEVICE_PRIM Then
                                         PRIMDeviceAttached = True
+                                        lblConnectusb.Text = StatusDeviceAttached
                                         If frmMainInitialWaiting = True Then  'USB connected after Software initial completed
                                             ' "~" is Enter in SendKeys notation. It goes to
                                             ' whichever window has focus.

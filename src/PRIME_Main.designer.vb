@@ -169,7 +169,6 @@ Partial Class PRIME_Main
         Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
         Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(37, 20)
         Me.ToolStripStatusLabel2.Text = "SN#"
-        Me.ToolStripStatusLabel2.Visible = False
         '
         'ContextMenuStrip1
         '
@@ -805,6 +804,7 @@ Partial Class PRIME_Main
         Me.panelFunction.Controls.Add(Me.cboPName)
         Me.panelFunction.Controls.Add(Me.lblPossibleStone)
         Me.panelFunction.Controls.Add(Me.cboStone)
+        Me.panelFunction.Enabled = False
         Me.panelFunction.Location = New System.Drawing.Point(397, 39)
         Me.panelFunction.Margin = New System.Windows.Forms.Padding(4)
         Me.panelFunction.Name = "panelFunction"
@@ -1179,6 +1179,7 @@ Partial Class PRIME_Main
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.panelAll)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.MinimumSize = New System.Drawing.Size(1326, 806)
         Me.Name = "PRIME_Main"

@@ -115,36 +115,12 @@ Partial Public Class PRIME_Main
 #End Region
 
 #Region ":::::: Software Firmware Detail ::::::"
-    Private FirmwareServerConnect As Boolean , _
-    FirmwareServerWebsite As String , _
-    FirmwareServerPath1 As String , _
-    FirmwareServerPath2 As String , _
-    FirmwareServerPath3 As String , _
-    FirmwareServerPath4 As String , _
-    FirmwareServerPath5 As String
-
-    Private FirmwareServerWebsitePath As String , _
-    FirmwareLocFileCheck As String , _
-    FirmwareSerFileCheck As String , _
-    FirmwarePathHex As String , _
-    FirmwarePathExe As String , _
-    FirmwareName As String , _
-    FirmwareUpdaterExe As String
+    Private FirmwareServerConnect As Boolean
 
 #End Region
 
 #Region ":::::: Software Detail ::::::"
-    Private SoftwareServerConnect As Boolean , _
-    SoftwareServerWebsite As String , _
-    SoftwareServerPath1 As String , _
-    SoftwareServerPath2 As String , _
-    SoftwareServerPath3 As String , _
-    SoftwareServerPath4 As String , _
-    SoftwareServerPath5 As String
-
-    Private SoftwareServerWebsitePath As String , _
-    SoftwareLocFileCheck As String , _
-    SoftwareSerFileCheck As String
+    Private SoftwareServerConnect As Boolean
 
 #End Region
 #End Region

@@ -42,6 +42,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.vendor.example/")>  _
+        Public ReadOnly Property ServerWebsite1() As String
+            Get
+                Return CType(Me("ServerWebsite1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.vendor.example/")>  _
+        Public ReadOnly Property ServerWebsite2() As String
+            Get
+                Return CType(Me("ServerWebsite2"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

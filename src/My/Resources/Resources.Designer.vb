@@ -628,9 +628,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Presidium_white() As System.Drawing.Bitmap
+        Friend ReadOnly Property Ralrolin_white() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Presidium_white", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Ralrolin_white", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
