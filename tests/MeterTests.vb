@@ -16,6 +16,7 @@ Public Class MeterTests
         RunUi(Sub()
                   Dim form = Detected(False)
                   Assert.True(form.panelFunction.Enabled)
+                  Assert.True(form.ToolStripStatusLabel2.Visible)
                   Assert.True(form.btnConnected.Enabled)
                   Assert.Equal("1.05", GetField(form, "DeviceFirmwareVersion"))
                   Assert.Equal("AB12345", GetField(form, "DeviceSerialNo"))
