@@ -18,4 +18,5 @@ if [ -z "$PRIM_METER_STATE" ]; then
 fi
 echo "meter state file: $PRIM_METER_STATE; opener log: ${XDG_OPEN_LOG:=/tmp/xdg-open.log}"
 export PRIM_METER_STATE XDG_OPEN_LOG MONO_IOMAP=all PATH="$here/desktop:$PATH"
-xvfb-run -a -s "-screen 0 1600x900x24" mono "$out/PRIM.exe"
+# The program's temp folder (TMPDIR, where its $prim folder goes) is handed to Mono alone.
+TMPDIR=/tmp xvfb-run -a -s "-screen 0 1600x900x24" env TMPDIR="${TMPDIR:-/tmp}" mono "$out/PRIM.exe"
