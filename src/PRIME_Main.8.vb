@@ -118,8 +118,9 @@ Partial Public Class PRIME_Main
     Private Sub CheckFirmwareUpgrade()
         If FWCheckThread IsNot Nothing Then FWCheckThread.Join()
         If FirmwareServerConnect = False Then Exit Sub
-        Dim HexFile As String = GetFilePathToSave() + FirmwarePathHex + FirmwareName
-        Dim NewVersion As String = File.ReadAllText(GetFilePathToSave() + FirmwarePathHex + FirmwareLocFileCheck).Trim()
+        Dim SaveToPath As String = GetFilePathToSave() + FirmwarePathHex
+        Dim HexFile As String = SaveToPath + FirmwareName
+        Dim NewVersion As String = File.ReadAllText(SaveToPath + FirmwareLocFileCheck).Trim()
 
         FirmwareUpgradeWaiting = True
         Dim diag_result As MsgBoxResult = MsgBoxShowOnTop.Show("PRIM firmware " & NewVersion & " available !!, Upgrade firmware now?", "New firmware version !!", MessageBoxButtons.YesNo)
