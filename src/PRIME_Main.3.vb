@@ -250,7 +250,7 @@ Partial Public Class PRIME_Main
                         MSGBOX_OUT("CheckSoftwareDownload: Lower version software !!")
                     End If
                 Catch ex As Exception
-
+                    If Not panelAll.Enabled Then frmMainPanelAllEnable(True)
                 End Try
             Else
                 Debug.WriteLine("CheckSoftwareDownload: No new software !!")

@@ -42,10 +42,12 @@ Partial Public Class PRIME_Main
             ProdPicBoxChangeCnt += 1
             ProdPicBoxDisplayCnt += 1
             ' The three counters restart together so they never grow without bound. ChangeCnt and
-            ' DisplayCnt only ever advance and reset as a pair, which keeps them equal.
+            ' DisplayCnt only ever advance and reset as a pair, which keeps them equal. They restart
+            ' at a multiple of both totals that is not below ProdShowBoxTotal, so the slot, the
+            ' picture and the picture to hide go on as before.
             If ProdPicBoxDisplayCnt = 15000 Then
-                ProdPicBoxChangeCnt = 0
-                ProdPicBoxDisplayCnt = 0
+                ProdPicBoxChangeCnt = ProdShowBoxTotal * ProdPicBoxTotal
+                ProdPicBoxDisplayCnt = ProdShowBoxTotal * ProdPicBoxTotal
                 ProdPicBoxHidenCnt = 0
             End If
         End If

@@ -46,7 +46,7 @@ Public Class UpdatesTests
     End Sub
 
     <Fact>
-    Public Sub TheDownloadDialogFetchesEveryFileOrStopsOnCancel()
+    Public Sub TheDownloadDialogsFetchEveryFileOrStopOnCancel()
         Fresh()
         Publish("one.txt", "1")
         Publish("two.txt", "2")
@@ -64,6 +64,17 @@ Public Class UpdatesTests
                           Next
                       End Sub
         Answers("Do you want to cancel?") = DialogResult.OK
+        Dim ShowAndCancel = Sub(dialog As Form, cancel As Button)
+                                Using press As New Timer With {.Interval = 500}
+                                    AddHandler press.Tick, Sub()
+                                                               press.Stop()
+                                                               Raise(cancel, "OnClick", EventArgs.Empty)
+                                                           End Sub
+                                    press.Start()
+                                    dialog.ShowDialog()
+                                End Using
+                                dialog.Dispose()
+                            End Sub
         RunUi(Sub()
                   Prepare({"one.txt", "two.txt"})
                   Using dialog As New PRIM.frmDownload2
@@ -81,17 +92,41 @@ Public Class UpdatesTests
                   Prepare({"one.txt", "two.txt"})
                   globalVariable.frmDownload2RemoteFile(0) = "http://127.0.0.1:" & CType(stalled.LocalEndpoint, Net.IPEndPoint).Port & "/never.bin"
                   IO.File.Delete(Path.Combine(local, "two.txt"))
-                  Using cancelled As New PRIM.frmDownload2, press As New Timer With {.Interval = 200}
-                      AddHandler press.Tick, Sub()
-                                                 press.Stop()
-                                                 Raise(cancelled.btnCancel, "OnClick", EventArgs.Empty)
-                                             End Sub
-                      press.Start()
-                      cancelled.ShowDialog()
-                  End Using
+                  Dim dialog2 As New PRIM.frmDownload2
+                  ShowAndCancel(dialog2, dialog2.btnCancel)
                   Assert.True(globalVariable.frmDownload2CancelFlag)
                   Pump(500)
                   Assert.False(IO.File.Exists(Path.Combine(local, "two.txt")))
+
+                  ' The firmware dialog, cancelled while its first file is still arriving.
+                  Dim trickle As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+                  trickle.Start()
+                  Dim slow As New Threading.Thread(Sub()
+                                                       Using client = trickle.AcceptTcpClient(), stream = client.GetStream()
+                                                           Dim reader As New StreamReader(stream)
+                                                           While reader.ReadLine() <> ""
+                                                           End While
+                                                           Dim head() As Byte = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: 1000000" & vbCrLf & vbCrLf)
+                                                           Try
+                                                               stream.Write(head, 0, head.Length)
+                                                               For i As Integer = 1 To 10000
+                                                                   stream.Write(New Byte(99) {}, 0, 100)
+                                                                   Threading.Thread.Sleep(10)
+                                                               Next
+                                                           Catch ex As IOException
+                                                           End Try
+                                                       End Using
+                                                   End Sub) With {.IsBackground = True}
+                  slow.Start()
+                  globalVariable.frmDownloadRemoteFile1 = "http://127.0.0.1:" & CType(trickle.LocalEndpoint, Net.IPEndPoint).Port & "/PRIM.hex"
+                  globalVariable.frmDownloadLocalFile1 = Path.Combine(local, "PRIM.hex")
+                  globalVariable.frmDownloadCancelFlag = False
+                  Dim dialog1 As New PRIM.frmDownload
+                  ShowAndCancel(dialog1, dialog1.btnCancel)
+                  Assert.True(globalVariable.frmDownloadCancelFlag)
+                  Pump(1000)
+                  Assert.False(IO.File.Exists(globalVariable.frmDownloadLocalFile1))
+                  trickle.Stop()
               End Sub)
         stalled.Stop()
     End Sub
