@@ -53,11 +53,9 @@ Public Class frmDownload
     ''' </summary>
     Private Sub Download_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         CType(sender, WebClient).Dispose()
-        If (e.Cancelled Or e.Error IsNot Nothing) And IO.File.Exists(CStr(e.UserState)) Then
-            IO.File.Delete(CStr(e.UserState))
-        End If
-        If e.Error IsNot Nothing And Not e.Cancelled Then
-            DownloadFailed(e.Error.Message)
+        If e.Cancelled Or e.Error IsNot Nothing Then
+            If IO.File.Exists(CStr(e.UserState)) Then IO.File.Delete(CStr(e.UserState))
+            If Not e.Cancelled Then DownloadFailed(e.Error.Message)
         End If
     End Sub
 
