@@ -54,8 +54,7 @@ Partial Public Class PRIME_Main
     End Sub
 
     ''' <summary>
-    ''' Each box opens the link with its own number. The 15th uses ProdPicBoxTotalInit, which equals
-    ''' 15.
+    ''' Each box opens the link with its own number.
     ''' </summary>
     Private Sub ProdPicBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         System.Diagnostics.Process.Start(ProdLinkAllDynamic(1))
@@ -114,7 +113,7 @@ Partial Public Class PRIME_Main
     End Sub
 
     Private Sub ProdPicBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        System.Diagnostics.Process.Start(ProdLinkAllDynamic(ProdPicBoxTotalInit))
+        System.Diagnostics.Process.Start(ProdLinkAllDynamic(15))
     End Sub
 
     ''' <summary>
@@ -192,8 +191,8 @@ Partial Public Class PRIME_Main
     End Sub
 
     Private Sub ProdPicBox15_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ProdPicBox(ProdPicBoxTotalInit).Image = ProdImage1AllDynamic(ProdPicBoxTotalInit)
-        ProdPicBoxN(ProdPicBoxTotalInit).Image = ProdImage1AllDynamic(ProdPicBoxTotalInit)
+        ProdPicBox(15).Image = ProdImage1AllDynamic(15)
+        ProdPicBoxN(15).Image = ProdImage1AllDynamic(15)
     End Sub
 
     Private Sub ProdPicBox1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -267,8 +266,8 @@ Partial Public Class PRIME_Main
     End Sub
 
     Private Sub ProdPicBox15_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ProdPicBox(ProdPicBoxTotalInit).Image = ProdImage2AllDynamic(ProdPicBoxTotalInit)
-        ProdPicBoxN(ProdPicBoxTotalInit).Image = ProdImage2AllDynamic(ProdPicBoxTotalInit)
+        ProdPicBox(15).Image = ProdImage2AllDynamic(15)
+        ProdPicBoxN(15).Image = ProdImage2AllDynamic(15)
     End Sub
 
     Private Sub ProdLink_Click(ByVal Prod As Integer)

@@ -88,7 +88,7 @@ Partial Public Class PRIME_Main
         frmDownload.ShowDialog()
         frmDownload.Dispose()
         FirmwareServerConnect = Not globalVariable.frmDownloadCancelFlag
-        ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
+        ToolStripProgBarPercent = 100
     End Sub
 
     Private Sub CheckFirmwareDownloadMultiple()
@@ -103,7 +103,7 @@ Partial Public Class PRIME_Main
                 FirmwareServerWebsitePath = FirmwareServerWebsite + FirmwareServerPath(i)
                 CheckFirmwareDownload()
             End If
-            ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
+            ToolStripProgBarPercent = 100
             If FirmwareServerConnect Then
                 Exit For
             End If
@@ -133,8 +133,8 @@ Partial Public Class PRIME_Main
         tmrUsbNextState = TIMER_STATE__ENTERBOOT
         Dim Waited As Integer = 0
         While EnterBootCompleted = False And Waited < TIMER_TIME_OUT_MS__ENTERBOOT
-            Threading.Thread.Sleep(TIMER_STARTUP_INTERVAL3)
-            Waited += TIMER_STARTUP_INTERVAL3
+            Threading.Thread.Sleep(100)
+            Waited += 100
         End While
         If EnterBootCompleted = False Then
             MsgBoxShowOnTop.Show("PRIM did not enter boot mode, please try again.")

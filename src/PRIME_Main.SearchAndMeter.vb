@@ -679,8 +679,8 @@ Partial Public Class PRIME_Main
                                         RI = temp(2) * 256 + temp(1)
                                         RI2(4) = RI \ 1000
                                         RI = RI Mod 1000
-                                        RI2(3) = RI \ TIMER_STARTUP_INTERVAL3
-                                        RI = RI Mod TIMER_STARTUP_INTERVAL3
+                                        RI2(3) = RI \ 100
+                                        RI = RI Mod 100
                                         RI2(2) = RI \ 10
                                         RI = RI Mod 10
                                         RI2(1) = RI
@@ -761,10 +761,9 @@ Partial Public Class PRIME_Main
                                 If MyHIDDevice.ReadAndWriteToDeviceGetData(temp, 24) = True Then
                                     DeviceSerialNo = ""
                                     DeviceSerialNoStr = ""
-                                    ' A serial is read only when byte 3 is neither
-                                    ' UPDATE_STATUS_MODE__STOP nor 0. Otherwise DeviceSerialNo is
-                                    ' set to SerialNoUndefined.
-                                    If temp(3) = UPDATE_STATUS_MODE__STOP Or temp(3) = 0 Then
+                                    ' A serial is read only when byte 3 is neither 255 nor 0.
+                                    ' Otherwise DeviceSerialNo is set to SerialNoUndefined.
+                                    If temp(3) = 255 Or temp(3) = 0 Then
                                         DeviceSerialNo = SerialNoUndefined
                                     Else
                                         ' Up to 20 characters are taken, from byte 3, ending early

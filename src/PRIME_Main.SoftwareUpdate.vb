@@ -184,7 +184,7 @@ Partial Public Class PRIME_Main
                 If tmpServerVersion3 <> -1 Then
                     tmpServerVersion = tmpServerVersion.Substring(0, tmpServerVersion2 + tmpServerVersion3)
                 End If
-                ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
+                ToolStripProgBarPercent = 100
 
                 Try
                     If New Version(tmpServerVersion) > New Version(SoftwareVersion) Then
@@ -260,7 +260,7 @@ Partial Public Class PRIME_Main
             Debug.WriteLine("CheckSoftwareDownload: Connect fail !!")
             MSGBOX_OUT("CheckSoftwareDownload: Connect fail !!")
         End If
-        ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
+        ToolStripProgBarPercent = 100
     End Sub
     Private Sub CheckSoftwareDownloadMultiple()
         SoftwareServerConnect = False
@@ -274,7 +274,7 @@ Partial Public Class PRIME_Main
                 SoftwareServerWebsitePath = SoftwareServerWebsite + SoftwareServerPath(i)
                 CheckSoftwareDownload()
             Else
-                ToolStripProgBarPercent = TIMER_STARTUP_INTERVAL3
+                ToolStripProgBarPercent = 100
             End If
             If SoftwareServerConnect Then
                 Exit For
