@@ -443,7 +443,7 @@ Partial Public Class PRIME_Main
         tmrUSB.Enabled = True
         If (MyHIDDevice.FindTheHID(Me.Name, Me.Handle) = True) Then
             tmrUsbNextState = 1
-            UsbCheckDeviceState = 1
+            UsbCheckDeviceState = CMD_STATE__START
         Else
             ' With no device found, the function panel is disabled until it is enabled again.
             panelFunctionEnable(False)

@@ -129,7 +129,7 @@ Partial Public Class PRIME_Main
 
         EnterBootCompleted = False
         UsbEnterBootCmd = CMD_ENTER_BOOT
-        UsbEnterBoot = 1
+        UsbEnterBoot = CMD_STATE__START
         tmrUsbNextState = TIMER_STATE__ENTERBOOT
         Dim Waited As Integer = 0
         While EnterBootCompleted = False And Waited < TIMER_TIME_OUT_MS__ENTERBOOT

@@ -378,13 +378,13 @@ Partial Public Class PRIME_Main
     End Sub
 
     ''' <summary>
-    ''' Queues RI polling from step 1. tmrUSB_Tick picks it up on its next idle tick. The failure
-    ''' counter starts fresh.
+    ''' Queues RI polling from CMD_STATE__START. tmrUSB_Tick picks it up on its next idle tick.
+    ''' The failure counter starts fresh.
     ''' </summary>
     Private Sub ReceiveRIConnect(ByVal En As Boolean)
         btnConnect.Text = "Disconnect"
         tmrUsbNextState = TIMER_STATE__RECEIVERI
-        UsbReceiveRI = 1
+        UsbReceiveRI = CMD_STATE__START
         ReadWriteFalseCount = 0
         lblDisplay.Enabled = True
         btnEnter.Enabled = True
@@ -436,7 +436,7 @@ Partial Public Class PRIME_Main
     Private Sub btnReset_Click(ByVal sender As Object, ByVal e As EventArgs)
         ' Queues the reset command through the ENTERBOOT state. It is sent at the next idle tick,
         ' not here.
-        UsbEnterBoot = 1
+        UsbEnterBoot = CMD_STATE__START
         UsbEnterBootCmd = CMD_RESET_DEVICE
         tmrUsbNextState = TIMER_STATE__ENTERBOOT
         lblDisplay.Text = "1" & decimalSeparator & "000"
@@ -521,12 +521,12 @@ Partial Public Class PRIME_Main
 
         ' WM_DEVICECHANGE (0x219) is raised by Windows when devices arrive or leave.
         ' OnDeviceChange decides whether this device is present. Arrival queues the device check
-        ' at step 1.
+        ' at CMD_STATE__START.
         If m.Msg = WM_DEVICECHANGE Then
             If MyHIDDevice.OnDeviceChange(Me.Name, Me.Handle, m) = True Then
                 panelFunctionEnable(EN_ENABLE)
                 tmrUsbNextState = TIMER_STATE__CHKDEVICE
-                UsbCheckDeviceState = 1
+                UsbCheckDeviceState = CMD_STATE__START
             Else
                 'Detach
                 PRIMDeviceAttached = False
@@ -542,8 +542,8 @@ Partial Public Class PRIME_Main
     Private Sub tmrUSB_Tick(sender As Object, e As EventArgs) Handles tmrUSB.Tick
         Dim temp() As Byte
         Dim i As Integer
-        ' Elapsed time accumulates on every tick, even skipped ones. Each step 1 resets it to 0,
-        ' so the 2000 ms read timeouts are measured from sending the command.
+        ' Elapsed time accumulates on every tick, even skipped ones. Each CMD_STATE__START resets
+        ' it to 0, so the 2000 ms read timeouts are measured from sending the command.
         tmrUsbTimeCount += tmrUSB.Interval
         ' tmrUsbInTime guards against re-entry. A tick that arrives while the previous one is
         ' still inside the state machine (for example during a MessageBox) returns at once, and
@@ -558,32 +558,32 @@ Partial Public Class PRIME_Main
             Select Case tmrUsbState
                 ' The machine only changes state from IDLE, by taking tmrUsbNextState and clearing
                 ' it. Other code requests work by setting tmrUsbNextState plus the step variable
-                ' to 1. In each state, step 1 sends the command, step 2 polls for the reply and
-                ' step 4 returns to IDLE.
+                ' to CMD_STATE__START. In each state, CMD_STATE__START sends the command,
+                ' CMD_STATE__WAITING polls for the reply and CMD_STATE__SUCCESS returns to IDLE.
                 Case TIMER_STATE__IDLE
                     tmrUsbState = tmrUsbNextState
                     tmrUsbNextState = TIMER_STATE__IDLE
 
                 Case TIMER_STATE__CHKDEVICE
                     Select Case UsbCheckDeviceState
-                        Case 1
+                        Case CMD_STATE__START
 
                             tmrUsbTimeCount = 0
                             If MyHIDDevice.ReadAndWriteToDevice(Me.Name, Me.Handle, CMD_CHECK_DEVICE, 0) = False Then
                                 Debug.WriteLine("TIMER_STATE__CHKDEVICE: Write false !!")
                                 panelFunctionEnable(EN_DISABLE)
-                                UsbCheckDeviceState = 4
+                                UsbCheckDeviceState = CMD_STATE__SUCCESS
                             Else
-                                UsbCheckDeviceState = 2
+                                UsbCheckDeviceState = CMD_STATE__WAITING
                             End If
-                        Case 2
+                        Case CMD_STATE__WAITING
                             If tmrUsbTimeCount > 2000 Then
                                 Debug.WriteLine("TIMER_STATE__CHKDEVICE: Read time out !!")
                                 panelFunctionEnable(EN_DISABLE)
-                                UsbCheckDeviceState = 4
+                                UsbCheckDeviceState = CMD_STATE__SUCCESS
                             Else
-                                ' A False result means no reply yet, so step 2 runs again on the
-                                ' next tick until data arrives or the timeout hits.
+                                ' A False result means no reply yet, so CMD_STATE__WAITING runs
+                                ' again on the next tick until data arrives or the timeout hits.
                                 If MyHIDDevice.ReadAndWriteToDeviceGetData(temp, 20) = True Then
                                     If temp(2) = DEVICE_PRIM Then
                                         PRIMDeviceAttached = True
@@ -620,19 +620,19 @@ Partial Public Class PRIME_Main
                                         panelFunctionEnable(EN_DISABLE)
                                     End If
                                     Debug.WriteLine("TIMER_STATE__CHKDEVICE: Complete")
-                                    UsbCheckDeviceState = 4
+                                    UsbCheckDeviceState = CMD_STATE__SUCCESS
                                 End If
                             End If
                         ' Whether or not the check succeeded, a serial-number read is always
                         ' queued next.
-                        Case 4
+                        Case CMD_STATE__SUCCESS
                             tmrUsbState = TIMER_STATE__IDLE
-                            UsbCheckDeviceState = 0
+                            UsbCheckDeviceState = CMD_STATE__IDLE
                             Dim localTempBool As Boolean
 
                             localTempBool = True
                             tmrUsbNextState = TIMER_STATE__RDWRSERIAL
-                            UsbRdWrSerial = 1
+                            UsbRdWrSerial = CMD_STATE__START
                             UsbRdWrSerialCmd = CMD_RDWRSERIAL_RD
 
                         Case Else
@@ -641,7 +641,7 @@ Partial Public Class PRIME_Main
 
                 Case TIMER_STATE__RECEIVERI
                     Select Case UsbReceiveRI
-                        Case 1
+                        Case CMD_STATE__START
                             tmrUsbTimeCount = 0
                             If MyHIDDevice.ReadAndWriteToDevice(Me.Name, Me.Handle, CMD_RECEIVE_RI, 0) = False Then
                                 Debug.WriteLine("TIMER_STATE__RECEIVERI: Write false !!")
@@ -651,18 +651,18 @@ Partial Public Class PRIME_Main
                                 If ReadWriteFalseCount > 10 Then
                                     ReceiveRIDisConnect(EN_DISABLE)
                                 End If
-                                UsbReceiveRI = 4
+                                UsbReceiveRI = CMD_STATE__SUCCESS
                             Else
-                                UsbReceiveRI = 2
+                                UsbReceiveRI = CMD_STATE__WAITING
                             End If
-                        Case 2
+                        Case CMD_STATE__WAITING
                             If tmrUsbTimeCount > 2000 Then
                                 Debug.WriteLine("TIMER_STATE__RECEIVERI: Read time out !!")
                                 ReadWriteFalseCount += 1
                                 If ReadWriteFalseCount > 10 Then
                                     ReceiveRIDisConnect(EN_DISABLE)
                                 End If
-                                UsbReceiveRI = 4
+                                UsbReceiveRI = CMD_STATE__SUCCESS
                             Else
                                 If MyHIDDevice.ReadAndWriteToDeviceGetData(temp, 4) = True Then
                                     ' The button caption doubles as the connection state:
@@ -703,21 +703,21 @@ Partial Public Class PRIME_Main
                                             End If
                                         End If
                                     End If
-                                    UsbReceiveRI = 4
+                                    UsbReceiveRI = CMD_STATE__SUCCESS
                                     ReadWriteFalseCount = 0
                                 End If
                             End If
-                        Case 4
+                        Case CMD_STATE__SUCCESS
                             tmrUsbState = TIMER_STATE__IDLE
                             If btnConnect.Text = "Connect" Then
-                                UsbReceiveRI = 0
+                                UsbReceiveRI = CMD_STATE__IDLE
                             Else
                                 ' Polling re-arms itself only while no other state is queued. If a
                                 ' check, boot or serial request was queued meanwhile, RI reading
                                 ' is stopped so that request can run.
                                 If tmrUsbNextState = TIMER_STATE__IDLE Then
                                     tmrUsbNextState = TIMER_STATE__RECEIVERI
-                                    UsbReceiveRI = 1
+                                    UsbReceiveRI = CMD_STATE__START
                                 Else
                                     ReceiveRIDisConnect(EN_DISABLE)
                                 End If
@@ -728,35 +728,35 @@ Partial Public Class PRIME_Main
 
                 Case TIMER_STATE__ENTERBOOT
                     Select Case UsbEnterBoot
-                        Case 1
+                        Case CMD_STATE__START
                             tmrUsbTimeCount = 0
 
                             If MyHIDDevice.ReadAndWriteToDevice(Me.Name, Me.Handle, UsbEnterBootCmd, 0) = False Then
                                 Debug.WriteLine("TIMER_STATE__ENTERBOOT: Write false !!")
-                                UsbEnterBoot = 4
+                                UsbEnterBoot = CMD_STATE__SUCCESS
                             Else
                                 EnterBootCompleted = True
-                                UsbEnterBoot = 4
+                                UsbEnterBoot = CMD_STATE__SUCCESS
                             End If
-                        Case 4
+                        Case CMD_STATE__SUCCESS
                             tmrUsbState = TIMER_STATE__IDLE
-                            UsbEnterBoot = 0
+                            UsbEnterBoot = CMD_STATE__IDLE
                     End Select
 
                 Case TIMER_STATE__RDWRSERIAL
                     Select Case UsbRdWrSerial
-                        Case 1
+                        Case CMD_STATE__START
                             tmrUsbTimeCount = 0
                             If MyHIDDevice.ReadAndWriteToDevice(Me.Name, Me.Handle, CMD_RDWRSERIAL_DEVICE, UsbRdWrSerialCmd) = False Then
                                 Debug.WriteLine("TIMER_STATE__RDWRSERIAL: Write false !!")
-                                UsbRdWrSerial = 4
+                                UsbRdWrSerial = CMD_STATE__SUCCESS
                             Else
-                                UsbRdWrSerial = 2
+                                UsbRdWrSerial = CMD_STATE__WAITING
                             End If
-                        Case 2
+                        Case CMD_STATE__WAITING
                             If tmrUsbTimeCount > 2000 Then
                                 Debug.WriteLine("TIMER_STATE__RDWRSERIAL: Read time out !!")
-                                UsbRdWrSerial = 4
+                                UsbRdWrSerial = CMD_STATE__SUCCESS
                             Else
                                 If MyHIDDevice.ReadAndWriteToDeviceGetData(temp, 24) = True Then
                                     DeviceSerialNo = ""
@@ -783,12 +783,12 @@ Partial Public Class PRIME_Main
                                         ToolStripStatusLabel1_TextChanged(sender, e)
                                     End If
                                     Debug.WriteLine("TIMER_STATE__RDWRSERIAL: Complete, Device SN: " & DeviceSerialNo)
-                                    UsbRdWrSerial = 4
+                                    UsbRdWrSerial = CMD_STATE__SUCCESS
                                 End If
                             End If
-                        Case 4
+                        Case CMD_STATE__SUCCESS
                             tmrUsbState = TIMER_STATE__IDLE
-                            UsbRdWrSerial = 0
+                            UsbRdWrSerial = CMD_STATE__IDLE
                         Case Else
                             tmrUsbState = TIMER_STATE__IDLE
                     End Select
