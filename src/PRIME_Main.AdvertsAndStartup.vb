@@ -391,12 +391,12 @@ Partial Public Class PRIME_Main
     End Function
 
     ''' <summary>
-    ''' The timer interval serves as the state: 50 is the first tick after load,
-    ''' TIMER_STARTUP_INTERVAL2 shows the startup form, and TIMER_STARTUP_INTERVAL3 polls until that
-    ''' form stops running.
+    ''' The timer interval serves as the state: TIMER_STARTUP_INTERVAL1 is the first tick after
+    ''' load, TIMER_STARTUP_INTERVAL2 shows the startup form, and TIMER_STARTUP_INTERVAL3 polls
+    ''' until that form stops running.
     ''' </summary>
     Private Sub tmrStartup_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrStartup.Tick
-        If (tmrStartup.Interval = 50) Then
+        If (tmrStartup.Interval = TIMER_STARTUP_INTERVAL1) Then
             tmrStartup.Stop()
 
             ToturialPath = GetFilePathToSave() & "$prim\" & SoftwareVersion & "." & SoftwareDate & "\tutor\"
@@ -442,7 +442,7 @@ Partial Public Class PRIME_Main
         tmrUSB.Interval = 10
         tmrUSB.Enabled = True
         If (MyHIDDevice.FindTheHID(Me.Name, Me.Handle) = True) Then
-            tmrUsbNextState = 1
+            tmrUsbNextState = TIMER_STATE__CHKDEVICE
             UsbCheckDeviceState = CMD_STATE__START
         Else
             ' With no device found, the function panel is disabled until it is enabled again.
@@ -596,8 +596,8 @@ Partial Public Class PRIME_Main
 
         CheckSoftwareDownload_ThreadStart()
 
-        ' The first startup tick is recognised by this exact value of 50.
-        tmrStartup.Interval = 50
+        ' The first startup tick is recognised by this exact value.
+        tmrStartup.Interval = TIMER_STARTUP_INTERVAL1
         tmrStartup.Start()
 
         ' Set last, after all offsets and controls are in place.

@@ -31,17 +31,17 @@ Partial Public Class PRIME_Main
     Dim decimalSeparator As String = System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.CurrencyDecimalSeparator
 
     ''' <summary>
-    ''' A VB bound of 5 gives six slots, 0 to 5, so the fixed-size path arrays below also hold six
-    ''' entries each.
+    ''' A VB bound of ServerWebsiteTotal, 5, gives six slots, 0 to 5, so the fixed-size path arrays
+    ''' below also hold six entries each.
     ''' </summary>
-    Dim ServerWebsite(5) As String
+    Dim ServerWebsite(ServerWebsiteTotal) As String
     Dim FirmwareServerWebsite As String = "http://www.gemmaker.example/"
     Dim FirmwareServerPath1 As String = "auto_upgrade/prim-v2_fw/"
     Dim FirmwareServerPath2 As String = ""
     Dim FirmwareServerPath3 As String = ""
     Dim FirmwareServerPath4 As String = ""
     Dim FirmwareServerPath5 As String = ""
-    Dim FirmwareServerPath(5) As String
+    Dim FirmwareServerPath(ServerWebsiteTotal) As String
     Dim FirmwareServerWebsitePath As String = FirmwareServerWebsite + FirmwareServerPath1
     Dim FirmwareLocFileCheck As String = "fw_version.TEXT"
     Dim FirmwareSerFileCheck As String = "fw_version_server.TEXT"
@@ -55,7 +55,7 @@ Partial Public Class PRIME_Main
     Dim SoftwareServerPath3 As String = ""
     Dim SoftwareServerPath4 As String = ""
     Dim SoftwareServerPath5 As String = ""
-    Dim SoftwareServerPath(5) As String
+    Dim SoftwareServerPath(ServerWebsiteTotal) As String
     Dim SoftwareServerWebsitePath As String = SoftwareServerWebsite + SoftwareServerPath1
     Dim SoftwareLocFileCheck As String = "sw_version.TEXT"
     Dim SoftwareSerFileCheck As String = "sw_version_server.TEXT"
@@ -83,7 +83,7 @@ Partial Public Class PRIME_Main
     ''' A bound of 10 gives 11 position slots, 0 to 10. That matches the 11 entries of each
     ''' *AllStatic array.
     ''' </summary>
-    Dim ProdShowBoxTotal As Integer = 10 ' old 9. 9th (Imitation/Synthetic) now its 10th (synthetic)
+    Dim ProdShowBoxTotal As Integer = ProdShowBoxTotalInit ' old 9. 9th (Imitation/Synthetic) now its 10th (synthetic)
     '==============================================================================
     Dim ProdPicBox(ProdPicBoxTotal) As PictureBox
     Dim ProdPicBoxPos(ProdShowBoxTotal) As PicBoxPosition ' Note: there are only 11 transistion position required
@@ -206,10 +206,10 @@ Partial Public Class PRIME_Main
     ''' <summary>
     ''' The bounds give 20, 4, 6 and 6 slots, because VB bounds are inclusive.
     ''' </summary>
-    Dim OriPosOffset(19) As Integer
-    Dim OrigSizeOffset(3) As Integer
-    Dim OriPosOffsetProdPicB(5) As Integer
-    Dim OriPosOffsetProdPicS(5) As Integer
+    Dim OriPosOffset(AutoposMaxItems) As Integer
+    Dim OrigSizeOffset(AutoposMaxGroup) As Integer
+    Dim OriPosOffsetProdPicB(AutoposMaxProcPicB) As Integer
+    Dim OriPosOffsetProdPicS(AutoposMaxProcPicS) As Integer
     '==============================================================================
     Dim StoneColName() As String = {"Black", "Blue", "Brown", "Colorless", "Gold", "Green", "Grey", "Orange", "Pink", "Purple", "Red", "Silver", "Violet", "White", "Yellow"}
     Dim StoneColColor() As Color = {Color.Black, Color.Blue, Color.Brown, Color.White, Color.Gold, Color.Green, Color.Gray, Color.Orange, Color.Pink, Color.Purple, Color.Red, Color.Silver, Color.Violet, Color.White, Color.Yellow}

@@ -24,10 +24,10 @@ Partial Public Class PRIME_Main
                 tmrUpdateStatusCountPrev = -1
             Case UPDATE_STATUS_MODE__SW_CHECK
                 ToolStripStatusLabel1.Text = strStatusSwChk
-                If tmrSwCheckMode = 3 Then tmrUpdateStatusMode = UPDATE_STATUS_MODE__STOP
+                If tmrSwCheckMode = FUNCTION_MODE__COMPLETE Then tmrUpdateStatusMode = UPDATE_STATUS_MODE__STOP
             Case UPDATE_STATUS_MODE__FW_CHECK
                 ToolStripStatusLabel1.Text = strStatusFwChk
-                If tmrFwCheckMode = 3 Then tmrUpdateStatusMode = UPDATE_STATUS_MODE__STOP
+                If tmrFwCheckMode = FUNCTION_MODE__COMPLETE Then tmrUpdateStatusMode = UPDATE_STATUS_MODE__STOP
             Case Else
                 ToolStripProgressBar1.Visible = False
                 ToolStripStatusLabel1.Text = ""
@@ -93,7 +93,7 @@ Partial Public Class PRIME_Main
 
     Private Sub CheckFirmwareDownloadMultiple()
         FirmwareServerConnect = False
-        For i As Integer = 1 To 5
+        For i As Integer = 1 To ServerWebsiteTotal
             ToolStripProgBarMax = 20
             ToolStripProgBarInitial = (i - 1) * ToolStripProgBarMax
             ToolStripProgBarPercent = 0
@@ -108,7 +108,7 @@ Partial Public Class PRIME_Main
                 Exit For
             End If
         Next
-        tmrFwCheckMode = 3                      'finish all thread
+        tmrFwCheckMode = FUNCTION_MODE__COMPLETE    'finish all thread
     End Sub
 
     ''' <summary>
@@ -151,7 +151,7 @@ Partial Public Class PRIME_Main
     Private Sub CheckFirmwareDownload_ThreadStart()
         FWCheckThread = New Threading.Thread(AddressOf CheckFirmwareDownloadMultiple)
         FWCheckThread.IsBackground = True
-        tmrFwCheckMode = 1
+        tmrFwCheckMode = FUNCTION_MODE__START
         tmrUpdateStatusModeNext = UPDATE_STATUS_MODE__FW_CHECK
         FWCheckThread.Start()
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class PRIME_Main
     Private Sub CheckFirmwareDownloadUpgrade_ThreadStart()
         FWCheckUpgradeThread = New Threading.Thread(AddressOf CheckFirmwareDownloadUpgrade)
         FWCheckUpgradeThread.IsBackground = True
-        tmrFwCheckMode = 1
+        tmrFwCheckMode = FUNCTION_MODE__START
         tmrUpdateStatusModeNext = UPDATE_STATUS_MODE__FW_CHECK
         FWCheckUpgradeThread.Start()
     End Sub

@@ -19,7 +19,7 @@ Partial Public Class PRIME_Main
             btnSearch2.Enabled = True
         End If
         Select Case Btn
-            Case 0    'all disabled
+            Case ckbEnDefault    'all disabled
                 ' Unticking a box raises its CheckedChanged handler, which re-enters this method
                 ' with that box's index and clears its text or selection. Only boxes that were
                 ' ticked raise the event.
@@ -42,7 +42,7 @@ Partial Public Class PRIME_Main
                 txtS2Family.BackColor = DisableCol
                 txtS2Family.Enabled = False
                 txtS2Hardness.BackColor = DisableCol
-            Case 1  'color selected
+            Case ckbEnColor  'color selected
                 If ckbColor.Checked = True Then
                     cboS2Color.Enabled = True
                     cboS2Color.BackColor = EnableCol
@@ -53,7 +53,7 @@ Partial Public Class PRIME_Main
                     ' Setting -1 raises SelectedIndexChanged, which hides the colour swatch.
                     cboS2Color.SelectedIndex = -1
                 End If
-            Case 2  'name selected
+            Case ckbEnName  'name selected
                 If ckbName.Checked = True Then
                     txtS2Name.Enabled = True
                     txtS2Name.BackColor = EnableCol
@@ -63,7 +63,7 @@ Partial Public Class PRIME_Main
                     txtS2Name.BackColor = DisableCol
                     txtS2Name.Text = ""
                 End If
-            Case 3  'RI selected
+            Case ckbEnRi  'RI selected
                 If ckbRI.Checked = True Then
                     txtS2RI.Enabled = True
                     txtS2RI.BackColor = EnableCol
@@ -73,7 +73,7 @@ Partial Public Class PRIME_Main
                     txtS2RI.BackColor = DisableCol
                     txtS2RI.Text = ""
                 End If
-            Case 4  'SG selected
+            Case ckbEnSg  'SG selected
                 If ckbSG.Checked = True Then
                     txtS2SG.Enabled = True
                     txtS2SG.BackColor = EnableCol
@@ -83,7 +83,7 @@ Partial Public Class PRIME_Main
                     txtS2SG.BackColor = DisableCol
                     txtS2SG.Text = ""
                 End If
-            Case 5  'hardness selected
+            Case ckbEnHardness  'hardness selected
                 If ckbHardness.Checked = True Then
                     txtS2Hardness.Enabled = True
                     txtS2Hardness.BackColor = EnableCol
@@ -93,7 +93,7 @@ Partial Public Class PRIME_Main
                     txtS2Hardness.BackColor = DisableCol
                     txtS2Hardness.Text = ""
                 End If
-            Case 6  'family selected
+            Case ckbEnFamily  'family selected
                 If ckbFamily.Checked = True Then
                     txtS2Family.Enabled = True
                     txtS2Family.BackColor = EnableCol
@@ -108,27 +108,27 @@ Partial Public Class PRIME_Main
     End Sub
 
     Private Sub ckbColor_CheckedChanged(sender As Object, e As EventArgs) Handles ckbColor.CheckedChanged
-        Fn_ckbCheck(1)
+        Fn_ckbCheck(ckbEnColor)
     End Sub
 
     Private Sub ckbName_CheckedChanged(sender As Object, e As EventArgs) Handles ckbName.CheckedChanged
-        Fn_ckbCheck(2)
+        Fn_ckbCheck(ckbEnName)
     End Sub
 
     Private Sub ckbRI_CheckedChanged(sender As Object, e As EventArgs) Handles ckbRI.CheckedChanged
-        Fn_ckbCheck(3)
+        Fn_ckbCheck(ckbEnRi)
     End Sub
 
     Private Sub ckbSG_CheckedChanged(sender As Object, e As EventArgs) Handles ckbSG.CheckedChanged
-        Fn_ckbCheck(4)
+        Fn_ckbCheck(ckbEnSg)
     End Sub
 
     Private Sub ckbHardness_CheckedChanged(sender As Object, e As EventArgs) Handles ckbHardness.CheckedChanged
-        Fn_ckbCheck(5)
+        Fn_ckbCheck(ckbEnHardness)
     End Sub
 
     Private Sub ckbFamily_CheckedChanged(sender As Object, e As EventArgs) Handles ckbFamily.CheckedChanged
-        Fn_ckbCheck(6)
+        Fn_ckbCheck(ckbEnFamily)
     End Sub
 
     Private Sub cboS2Color_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboS2Color.SelectedIndexChanged
@@ -333,7 +333,7 @@ Partial Public Class PRIME_Main
     Private Sub ClearAll_Function()
         Select Case (ButtonClickStatus)
             Case 0  'R.I. Reading
-                Fn_ckbCheck(0)
+                Fn_ckbCheck(ckbEnDefault)
                 DBSearchFlag = True
                 Fn_dbClrGrid()
                 ckbColor.Enabled = False
@@ -341,7 +341,7 @@ Partial Public Class PRIME_Main
                 ckbSG.Enabled = False
             Case 1   'Dictionary
                 Fn_CheckSearchAll()
-                Fn_ckbCheck(0)
+                Fn_ckbCheck(ckbEnDefault)
         End Select
         btnClearAll2.Enabled = True
     End Sub
@@ -577,7 +577,7 @@ Partial Public Class PRIME_Main
                                 UsbCheckDeviceState = CMD_STATE__WAITING
                             End If
                         Case CMD_STATE__WAITING
-                            If tmrUsbTimeCount > 2000 Then
+                            If tmrUsbTimeCount > TIMER_TIME_OUT_MS__CHKDEVICE Then
                                 Debug.WriteLine("TIMER_STATE__CHKDEVICE: Read time out !!")
                                 panelFunctionEnable(EN_DISABLE)
                                 UsbCheckDeviceState = CMD_STATE__SUCCESS
@@ -648,7 +648,7 @@ Partial Public Class PRIME_Main
                                 ReadWriteFalseCount += 1
                                 ' Failures are counted across polls and reset to 0 by any good
                                 ' read. Eleven failures in a row drop the connection.
-                                If ReadWriteFalseCount > 10 Then
+                                If ReadWriteFalseCount > READ_WRITE_FALSE_MAX Then
                                     ReceiveRIDisConnect(EN_DISABLE)
                                 End If
                                 UsbReceiveRI = CMD_STATE__SUCCESS
@@ -656,10 +656,10 @@ Partial Public Class PRIME_Main
                                 UsbReceiveRI = CMD_STATE__WAITING
                             End If
                         Case CMD_STATE__WAITING
-                            If tmrUsbTimeCount > 2000 Then
+                            If tmrUsbTimeCount > TIMER_TIME_OUT_MS__RECEIVERI Then
                                 Debug.WriteLine("TIMER_STATE__RECEIVERI: Read time out !!")
                                 ReadWriteFalseCount += 1
-                                If ReadWriteFalseCount > 10 Then
+                                If ReadWriteFalseCount > READ_WRITE_FALSE_MAX Then
                                     ReceiveRIDisConnect(EN_DISABLE)
                                 End If
                                 UsbReceiveRI = CMD_STATE__SUCCESS
@@ -754,7 +754,7 @@ Partial Public Class PRIME_Main
                                 UsbRdWrSerial = CMD_STATE__WAITING
                             End If
                         Case CMD_STATE__WAITING
-                            If tmrUsbTimeCount > 2000 Then
+                            If tmrUsbTimeCount > TIMER_TIME_OUT_MS__RDWRSERIAL Then
                                 Debug.WriteLine("TIMER_STATE__RDWRSERIAL: Read time out !!")
                                 UsbRdWrSerial = CMD_STATE__SUCCESS
                             Else

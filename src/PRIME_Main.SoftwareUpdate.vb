@@ -189,7 +189,7 @@ Partial Public Class PRIME_Main
                 Try
                     If New Version(tmpServerVersion) > New Version(SoftwareVersion) Then
                         Dim diag_result As MsgBoxResult = MsgBoxResult.Cancel
-                        tmrSwCheckMode = 3                      'user checked household soft ware update and found new version available 
+                        tmrSwCheckMode = FUNCTION_MODE__COMPLETE    'user checked household soft ware update and found new version available 
 
                         While frmMainInitialWaiting = True
                             Threading.Thread.Sleep(1000)
@@ -264,7 +264,7 @@ Partial Public Class PRIME_Main
     End Sub
     Private Sub CheckSoftwareDownloadMultiple()
         SoftwareServerConnect = False
-        For i As Integer = 1 To 5
+        For i As Integer = 1 To ServerWebsiteTotal
             ToolStripProgBarMax = 20
             ToolStripProgBarInitial = (i - 1) * ToolStripProgBarMax
             ToolStripProgBarPercent = 0
@@ -280,13 +280,13 @@ Partial Public Class PRIME_Main
                 Exit For
             End If
         Next
-        tmrSwCheckMode = 3                      'finish all thread
+        tmrSwCheckMode = FUNCTION_MODE__COMPLETE    'finish all thread
     End Sub
     Private Sub CheckSoftwareDownload_ThreadStart()
         SWCheckThread = New Threading.Thread(AddressOf CheckSoftwareDownloadMultiple)
         SWCheckThread.IsBackground = True
-        tmrSwCheckMode = 1
-        tmrUpdateStatusModeNext = 1
+        tmrSwCheckMode = FUNCTION_MODE__START
+        tmrUpdateStatusModeNext = UPDATE_STATUS_MODE__SW_CHECK
         SWCheckThread.Start()
     End Sub
 End Class
