@@ -271,8 +271,6 @@ Partial Public Class PRIME_Main
     End Sub
 
     Private Sub ProdLink_Click(ByVal Prod As Integer)
-        Dim ret As Boolean
-        ret = True
         System.Diagnostics.Process.Start(ProdLinkAllStatic(Prod))
     End Sub
 
@@ -459,15 +457,7 @@ Partial Public Class PRIME_Main
         Call ChangeSetting()
 
         'Shared variable setup
-        Dim ProdPostUpDwn As Integer = 255 / 2
-        Dim ProdShowBoxIndex As Integer = 33
         Dim I As Integer
-        Dim J As Integer
-        Dim postop As Integer
-        Dim SizeNormal As System.Drawing.Size
-        Dim ret As Boolean
-
-        ret = True
 
         panelFunction.Anchor = (((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
@@ -508,9 +498,6 @@ Partial Public Class PRIME_Main
         OriPosOffset(19) = lblConnectusb.Top
         OrigSizeOffset(3) = gbUSB.Height
 
-        SizeNormal.Width = 1600
-        SizeNormal.Height = Me.Height
-
         Me.Text = FormNameStr
 
         ' The window cannot be made smaller than its design size.
@@ -525,14 +512,6 @@ Partial Public Class PRIME_Main
 
         ToolStripStatusLabel1.Text = ""
         ToolStripStatusLabel2.Text = ""
-
-        Dim defaultTutor As Integer
-        Dim DirPath As String
-
-        Dim myReading As Boolean
-        Dim defaultTutoramp As Boolean
-        myReading = False
-        defaultTutoramp = True
 
         '//For form 2
         gbSearch.Hide()
@@ -586,13 +565,7 @@ Partial Public Class PRIME_Main
 
         InitialProdAdvertise()
 
-        Dim monitor_BatteryLevels As Boolean
-        monitor_BatteryLevels = True
-
         tmrUpdateStatus.Enabled = True
-
-        Dim ckbSoftwareTick As Boolean
-        ckbSoftwareTick = True
 
         CheckSoftwareDownload_ThreadStart()
 

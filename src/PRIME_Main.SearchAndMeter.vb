@@ -609,7 +609,6 @@ Partial Public Class PRIME_Main
                                             i += 1
                                         Loop Until i > 20
 
-                                        Dim IsToolboxRunFirst As Boolean = True
                                         If ChkFwDownloadProceed = True Then
                                             ChkFwDownloadProceed = False
                                             CheckFirmwareDownloadUpgrade_ThreadStart()
@@ -628,9 +627,6 @@ Partial Public Class PRIME_Main
                         Case CMD_STATE__SUCCESS
                             tmrUsbState = TIMER_STATE__IDLE
                             UsbCheckDeviceState = CMD_STATE__IDLE
-                            Dim localTempBool As Boolean
-
-                            localTempBool = True
                             tmrUsbNextState = TIMER_STATE__RDWRSERIAL
                             UsbRdWrSerial = CMD_STATE__START
                             UsbRdWrSerialCmd = CMD_RDWRSERIAL_RD
@@ -823,9 +819,6 @@ Partial Public Class PRIME_Main
 
         DBSearchFlag = True
         Fn_dbClrGrid()
-        Dim LastValCount As Boolean = False
-        Dim LoadRISetting As Boolean = True
-
         Fn_ckbSelect(1)
     End Sub
 
@@ -846,9 +839,6 @@ Partial Public Class PRIME_Main
         gbValue.Hide()
         btnEnter.Hide()
         gbSearch2.Location = New System.Drawing.Point(1, 147)
-
-        Dim LastValCount As Boolean = False
-        Dim LoadRISetting As Boolean = True
 
         Fn_ckbSelect(2)
 

@@ -42,9 +42,7 @@ Partial Public Class PRIME_Main
 
     Function GetFilePathToSave() As String
         Dim _FolderPath As String
-        Dim found As Boolean
 
-        found = False
         _FolderPath = My.Computer.FileSystem.SpecialDirectories.Temp + "\"
 
         FirmwarePathHex = ""
@@ -197,7 +195,6 @@ Partial Public Class PRIME_Main
                         Threading.Thread.Sleep(200)
                         frmMainPanelAllEnable(False)
 
-                        Dim ModelWaiting As Boolean = True
                         SaveToPath = SaveToPath + tmpServerVersion + "\"
                         'create New Version folder for multi-line web page to download
                         If My.Computer.FileSystem.DirectoryExists(SaveToPath) = False Then
@@ -215,8 +212,6 @@ Partial Public Class PRIME_Main
                             Debug.WriteLine("CheckSoftwareDownload: Invalid server file name !!")
                         End If
                         If diag_result = MsgBoxResult.Yes Then
-                            Dim CheckSoftDownload As Boolean = False
-                            Dim CheckSoftDownloadEn As Boolean = True
                             frmDownload2CancelFlag = False
                             frmDownload2FileTotal = ServerFileNameCount
                             For fileno As Integer = 0 To ServerFileNameCount - 1
