@@ -336,7 +336,7 @@ Partial Public Class PRIME_Main
         End If
     End Sub
 
-    Private Sub PRIME_MainNew_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub PRIME_Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim DirPos As String
         Dim ImgPos As String
         Try

@@ -362,7 +362,7 @@ Partial Public Class PRIME_Main
 
     End Sub
 
-    Private Sub btnConnect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnConnected.Click
+    Private Sub btnConnected_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnConnected.Click
         ' If the device call fails, the form stays disconnected and polling is not started.
         If (MyHIDDevice.ReadAndWriteToDevice(Me.Name, Me.Handle, 128, 128) = False) Then
             btnConnect.Enabled = True

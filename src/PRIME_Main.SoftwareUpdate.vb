@@ -158,29 +158,29 @@ Partial Public Class PRIME_Main
 
             If ServerFileName <> "" Then
                 Dim tmpServerVersion As String = ServerFileName
-                Dim tmpServerVersion2 As Integer
-                Dim tmpServerVersion3 As Integer
+                Dim CharPos As Integer
+                Dim NextDotPos As Integer
                 'find dot <version.xx>
                 tmpServerVersion = tmpServerVersion.Replace(SoftwareName, "")
                 tmpServerVersion = tmpServerVersion.Replace(".msi", "")
                 'replace v,V
-                tmpServerVersion2 = tmpServerVersion.IndexOf("v")
-                If tmpServerVersion2 <> -1 Then
-                    tmpServerVersion2 = tmpServerVersion2 + 1
-                    tmpServerVersion = tmpServerVersion.Substring(tmpServerVersion2, tmpServerVersion.Length - tmpServerVersion2)
+                CharPos = tmpServerVersion.IndexOf("v")
+                If CharPos <> -1 Then
+                    CharPos = CharPos + 1
+                    tmpServerVersion = tmpServerVersion.Substring(CharPos, tmpServerVersion.Length - CharPos)
                 End If
-                tmpServerVersion2 = tmpServerVersion.IndexOf("V")
-                If tmpServerVersion2 <> -1 Then
-                    tmpServerVersion2 = tmpServerVersion2 + 1
-                    tmpServerVersion = tmpServerVersion.Substring(tmpServerVersion2, tmpServerVersion.Length - tmpServerVersion2)
+                CharPos = tmpServerVersion.IndexOf("V")
+                If CharPos <> -1 Then
+                    CharPos = CharPos + 1
+                    tmpServerVersion = tmpServerVersion.Substring(CharPos, tmpServerVersion.Length - CharPos)
                 End If
-                Dim tmpServerVersion4 As String = tmpServerVersion
-                tmpServerVersion2 = tmpServerVersion4.IndexOf(".") + 1
-                tmpServerVersion4 = tmpServerVersion4.Substring(tmpServerVersion2, tmpServerVersion4.Length - tmpServerVersion2)
-                tmpServerVersion3 = tmpServerVersion4.IndexOf(".")
+                Dim AfterFirstDot As String = tmpServerVersion
+                CharPos = AfterFirstDot.IndexOf(".") + 1
+                AfterFirstDot = AfterFirstDot.Substring(CharPos, AfterFirstDot.Length - CharPos)
+                NextDotPos = AfterFirstDot.IndexOf(".")
                 'find more dot <version.xxx.xx>
-                If tmpServerVersion3 <> -1 Then
-                    tmpServerVersion = tmpServerVersion.Substring(0, tmpServerVersion2 + tmpServerVersion3)
+                If NextDotPos <> -1 Then
+                    tmpServerVersion = tmpServerVersion.Substring(0, CharPos + NextDotPos)
                 End If
                 ToolStripProgBarPercent = 100
 

@@ -71,7 +71,7 @@ Public Class frmDownload
     ''' <summary>
     ''' Re-activates the form whenever it loses focus, so it stays in front while downloading.
     ''' </summary>
-    Private Sub CheckSoftwareDownload(sender As Object, e As EventArgs) Handles MyBase.LostFocus
+    Private Sub frmDownload_LostFocus(sender As Object, e As EventArgs) Handles MyBase.LostFocus
         Activate()
     End Sub
     Private Sub frmDownload_Load(sender As Object, e As EventArgs) Handles MyBase.Load
