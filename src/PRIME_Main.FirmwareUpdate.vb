@@ -4,7 +4,7 @@ Partial Public Class PRIME_Main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The settings step: the form's display settings take their start values.
+    ''' Gives the form's display settings their start values.
     ''' </summary>
     Private Sub ChangeSetting()
         FormDisplayNetbookSize = FormDisplayNetbookSizeInit
